@@ -110,7 +110,7 @@ Public Class frmMain
         Me.Show()
         NotifyIcon1.Visible = False
     End Sub
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, ToolStripMenuItem1.Click
         If CheckBox1.Checked = True Then
             ' Unchecking raises CheckedChanged, which stops Timer1 and unlocks the controls before
             ' the settings are saved.

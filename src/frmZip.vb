@@ -1,0 +1,23 @@
+Public Class frmZip
+
+    Private Sub btnFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder.Click
+        If Folder.ShowDialog() = DialogResult.OK Then
+            txtFolder.Text = Folder.SelectedPath
+        End If
+    End Sub
+    Private Sub btnZip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZip.Click
+        If SaveZip.ShowDialog() = DialogResult.OK Then
+            txtZip.Text = SaveZip.FileName
+        End If
+    End Sub
+    Private Sub btnCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompress.Click
+        If txtFolder.Text.Length > 0 And txtZip.Text.Length > 0 Then
+            ' ZipFile does not overwrite; the Save dialog has already asked about an existing file.
+            IO.File.Delete(txtZip.Text)
+            IO.Compression.ZipFile.CreateFromDirectory(txtFolder.Text, txtZip.Text)
+            lblStatus.Text = "Files successful compressed"
+        Else : MsgBox("Please select the folder and the zip file")
+        End If
+    End Sub
+
+End Class
