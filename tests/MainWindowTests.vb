@@ -98,7 +98,6 @@ Public Class MainWindowTests
         f.txtInput.Text = NewTree()
         f.txtOutput.Text = NewTree()
         f.CheckBox1.Checked = True
-        f.btnTray.PerformClick()
         Dim chosen = FlipBallState()
         f.ToolStripMenuItem1.PerformClick()
         Assert.False(f.Timer1.Enabled Or f.CheckBox1.Checked)
