@@ -12,7 +12,7 @@ Public Class frmZip
     End Sub
     Private Sub btnCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompress.Click
         If txtFolder.Text.Length > 0 And txtZip.Text.Length > 0 Then
-            ' ZipFile does not overwrite; the Save dialog has already asked about an existing file.
+            ' ZipFile writes no file that exists already, so the chosen one is replaced.
             IO.File.Delete(txtZip.Text)
             IO.Compression.ZipFile.CreateFromDirectory(txtFolder.Text, txtZip.Text)
             lblStatus.Text = "Files successful compressed"
