@@ -25,6 +25,7 @@ Public Class frmMain
                 ' While the schedule is active, the time and both paths stay locked so each tick
                 ' uses the values on screen.
                 dt1.Enabled = False
+                lastTick = Date.Now
                 Timer1.Enabled = True
                 btnMove.Enabled = False
                 txtOutput.Enabled = False
@@ -48,16 +49,21 @@ Public Class frmMain
             btnMove.Enabled = True
         End If
     End Sub
+    Private lastTick As Date
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Timer1 ticks every 1000 ms and compares the clock to the chosen time to the second,
-        ' ignoring the date, so the copy runs only on a tick inside that exact second, at most
+        ' Timer1 ticks about every 1000 ms. The copy runs on the first tick at or after the chosen
+        ' second since the last tick, ignoring the date, so a late tick still copies, at most
         ' once per day.
-        If Date.Now.ToLongTimeString = dt1.Value.ToLongTimeString Then
+        Dim tick As Date = Date.Now
+        Dim due As Date = lastTick.Date.AddSeconds(Int(dt1.Value.TimeOfDay.TotalSeconds))
+        If due <= lastTick Then due = due.AddDays(1)
+        If tick >= due Then
             CopyFiles()
         Else
             lblStatus.Text = "BackPack active, will backup at: " & dt1.Value.ToLongTimeString
 
         End If
+        lastTick = tick
     End Sub
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
@@ -81,14 +87,22 @@ Public Class frmMain
 
         ' btnBall read ShowBallState in InitializeComponent before Load, so a value brought over
         ' here shows only on the next start.
-        My.Settings.Upgrade()
+        If My.Settings.UpgradeRequired Then
+            My.Settings.Upgrade()
+            My.Settings.UpgradeRequired = False
+        End If
         lbltime.Text = Date.Now.ToLongTimeString
         lblStatus.Text = "synoRo'06"
     End Sub
     Private Sub CopyFiles()
-        ' Passing True overwrites files already in the target. If the copy throws, the status,
-        ' balloon and title updates below do not run.
-        My.Computer.FileSystem.CopyDirectory(txtInput.Text, txtOutput.Text, True)
+        ' Passing True overwrites files already in the target. If the copy throws, the status
+        ' tells why and the balloon and title updates below do not run.
+        Try
+            My.Computer.FileSystem.CopyDirectory(txtInput.Text, txtOutput.Text, True)
+        Catch ex As Exception
+            lblStatus.Text = "BackUp failed: " & ex.Message
+            Exit Sub
+        End Try
         lblStatus.Text = "Files successful copied"
         Dim timeout As Integer = "2000"
         If btnBall.CheckState = CheckState.Checked Then
@@ -126,11 +140,13 @@ Public Class frmMain
 
         Dim fZip As New frmZip
         fZip.ShowDialog()
+        fZip.Dispose()
 
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim frmI As New frmInfo
         frmI.ShowDialog()
+        frmI.Dispose()
     End Sub
     Private Sub btnBall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBall.Click
         ' Saved at once because btnBall takes its CheckState from this setting at startup.

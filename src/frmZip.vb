@@ -13,9 +13,13 @@ Public Class frmZip
     Private Sub btnCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompress.Click
         If txtFolder.Text.Length > 0 And txtZip.Text.Length > 0 Then
             ' ZipFile writes no file that exists already, so the chosen one is replaced.
-            IO.File.Delete(txtZip.Text)
-            IO.Compression.ZipFile.CreateFromDirectory(txtFolder.Text, txtZip.Text)
-            lblStatus.Text = "Files successful compressed"
+            Try
+                IO.File.Delete(txtZip.Text)
+                IO.Compression.ZipFile.CreateFromDirectory(txtFolder.Text, txtZip.Text)
+                lblStatus.Text = "Files successful compressed"
+            Catch ex As Exception
+                lblStatus.Text = "Compress failed: " & ex.Message
+            End Try
         Else : MsgBox("Please select the folder and the zip file")
         End If
     End Sub

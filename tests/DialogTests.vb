@@ -25,6 +25,13 @@ Public Class DialogTests
                 Assert.Equal("b", reader.ReadToEnd())
             End Using
         End Using
+        Using dialog As New frmZip
+            dialog.Show()
+            dialog.txtFolder.Text = Path.Combine(folder, "missing")
+            dialog.txtZip.Text = zip
+            dialog.btnCompress.PerformClick()
+            Assert.StartsWith("Compress failed: ", dialog.lblStatus.Text)
+        End Using
     End Sub
 
     <Fact>

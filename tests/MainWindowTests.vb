@@ -27,6 +27,9 @@ Public Class MainWindowTests
             Assert.Equal("b", File.ReadAllText(Path.Combine(output, "sub", "b.txt")))
             Assert.Equal("Files successful copied", f.lblStatus.Text)
             Assert.StartsWith("synoRo - BackPack LE 2006 [", f.Text)
+            f.txtInput.Text = Path.Combine(output, "missing")
+            f.btnMove.PerformClick()
+            Assert.StartsWith("BackUp failed: ", f.lblStatus.Text)
         End Using
     End Sub
 
@@ -46,6 +49,16 @@ Public Class MainWindowTests
                           Return File.Exists(Path.Combine(output, "sub", "b.txt"))
                       End Function)
             Assert.Equal("a", File.ReadAllText(Path.Combine(output, "a.txt")))
+            ' A busy moment that lets no tick fall inside the chosen second still copies, once.
+            Directory.Delete(output, True)
+            f.dt1.Value = Date.Now.AddSeconds(1)
+            Threading.Thread.Sleep(2500)
+            PumpUntil(Function() File.Exists(Path.Combine(output, "sub", "b.txt")))
+            Assert.True(File.Exists(Path.Combine(output, "sub", "b.txt")))
+            Directory.Delete(output, True)
+            Dim later = Date.Now.AddSeconds(2)
+            PumpUntil(Function() Date.Now > later)
+            Assert.False(Directory.Exists(output))
             f.CheckBox1.Checked = False
             Assert.Equal("Deactivated", f.lblStatus.Text)
             Assert.False(f.Timer1.Enabled)

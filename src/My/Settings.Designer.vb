@@ -49,6 +49,17 @@ Namespace My
                 Me("ShowBallState") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property UpgradeRequired() As Boolean
+            Get
+                Return CType(Me("UpgradeRequired"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("UpgradeRequired") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
