@@ -79,11 +79,10 @@ Public Class frmMain
             ToolStripButton3.Enabled = True
         End If
 
-        Dim alt As Boolean = My.Computer.Keyboard.AltKeyDown
-        If alt = True Then
+        If My.Computer.Keyboard.AltKeyDown Then
             MsgBox("Thanx a lot, Microsoft :-)", MsgBoxStyle.Information, "by the way...")
         End If
-        lblUser.Text = SystemInformation.UserName.ToString
+        lblUser.Text = SystemInformation.UserName
 
         ' btnBall read ShowBallState in InitializeComponent before Load, so a value brought over
         ' here shows only on the next start.
@@ -104,9 +103,8 @@ Public Class frmMain
             Exit Sub
         End Try
         lblStatus.Text = "Files successful copied"
-        Dim timeout As Integer = "2000"
         If btnBall.CheckState = CheckState.Checked Then
-            NotifyIcon1.ShowBalloonTip(timeout, "BackPack", "BackPack hat die Daten erfolgreich upgedatet!" & vbCrLf & Date.Now, ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(2000, "BackPack", "BackPack hat die Daten erfolgreich upgedatet!" & vbCrLf & Date.Now, ToolTipIcon.Info)
         End If
         Me.Text = "synoRo - BackPack LE 2006 [" & Date.Now.ToLongTimeString & "h*]"
     End Sub
@@ -160,6 +158,6 @@ Public Class frmMain
         NotifyIcon1.Visible = False
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        dt1.Value = Date.Now.ToLocalTime
+        dt1.Value = Date.Now
     End Sub
 End Class
