@@ -152,8 +152,8 @@ Public Class frmMain
         My.Settings.Save()
     End Sub
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        Dim frmK As New frmContainer
-        frmK.Show()
+        Dim frmC As New frmContainer
+        frmC.Show()
         Me.Visible = False
         NotifyIcon1.Visible = False
     End Sub
